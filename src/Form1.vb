@@ -37,7 +37,8 @@ Public Class Form1
 
             Case MsgBoxResult.Yes
 
-                Me.Dispose()
+                ' Answering Yes lets the close go on, which ends the updater.
+                e.Cancel = False
             Case MsgBoxResult.No
 
                 ' Answering No cancels the close and keeps the form open.
@@ -81,6 +82,7 @@ Public Class Form1
         ' WaitForExit blocks the UI thread until the script ends, so the window stays unresponsive
         ' and no other update can start meanwhile.
         formU.WaitForExit()
+        formU.Dispose()
 
     End Sub
 
@@ -92,6 +94,7 @@ Public Class Form1
         formU.StartInfo.WorkingDirectory = "C:\NordeTec\"
         formU.Start()
         formU.WaitForExit()
+        formU.Dispose()
 
     End Sub
 
@@ -106,6 +109,7 @@ Public Class Form1
         formU.StartInfo.WorkingDirectory = "C:\NordeTec\"
         formU.Start()
         formU.WaitForExit()
+        formU.Dispose()
 
     End Sub
 
@@ -116,6 +120,7 @@ Public Class Form1
         formU.StartInfo.WorkingDirectory = "C:\NordeTec\"
         formU.Start()
         formU.WaitForExit()
+        formU.Dispose()
 
     End Sub
 
@@ -126,6 +131,7 @@ Public Class Form1
         formU.StartInfo.WorkingDirectory = "C:\NordeTec\"
         formU.Start()
         formU.WaitForExit()
+        formU.Dispose()
 
     End Sub
 
