@@ -10,7 +10,7 @@ Public Class Form1
     ''' <summary>
     ''' This runs on first display, so the How To page is shown first.
     ''' </summary>
-    Private Sub onload_form() Handles MyBase.Shown
+    Private Sub Form_Shown() Handles MyBase.Shown
         WebBrowser1.DocumentText = My.Resources.HowToUpdate
     End Sub
 
@@ -47,12 +47,12 @@ Public Class Form1
         End Select
     End Sub
 
-    Private Sub Label2_Click(sender As System.Object, e As System.EventArgs) Handles UpdateLog.Click
+    Private Sub UpdateLog_Click(sender As System.Object, e As System.EventArgs) Handles UpdateLog.Click
         WebBrowser1.DocumentText = My.Resources.UpdateLog
 
     End Sub
 
-    Private Sub Label3_Click(sender As System.Object, e As System.EventArgs) Handles HowTo.Click
+    Private Sub HowTo_Click(sender As System.Object, e As System.EventArgs) Handles HowTo.Click
         WebBrowser1.DocumentText = My.Resources.HowToUpdate
     End Sub
 
@@ -60,7 +60,7 @@ Public Class Form1
         WebBrowser1.DocumentText = My.Resources.Troubleshooting
     End Sub
 
-    Private Sub Label5_Click(sender As System.Object, e As System.EventArgs) Handles LocalFolder.Click
+    Private Sub LocalFolder_Click(sender As System.Object, e As System.EventArgs) Handles LocalFolder.Click
         Process.Start("explorer.exe", "C:\NordeTec\")
     End Sub
 
