@@ -73,28 +73,28 @@ Public Class Form1
     Private Sub Update150_Click(sender As System.Object, e As System.EventArgs) Handles Update150.Click
 
 
-        Dim formU As New Process()
-        formU.StartInfo.FileName = "C:\NordeTec\classic150upALL.bat"
+        Dim updateProcess As New Process()
+        updateProcess.StartInfo.FileName = "C:\NordeTec\classic150upALL.bat"
         ' The script runs with the program folder as its current directory, so relative paths
         ' inside it resolve there.
-        formU.StartInfo.WorkingDirectory = "C:\NordeTec\"
-        formU.Start()
+        updateProcess.StartInfo.WorkingDirectory = "C:\NordeTec\"
+        updateProcess.Start()
         ' WaitForExit blocks the UI thread until the script ends, so the window stays unresponsive
         ' and no other update can start meanwhile.
-        formU.WaitForExit()
-        formU.Dispose()
+        updateProcess.WaitForExit()
+        updateProcess.Dispose()
 
     End Sub
 
 
     Private Sub Update200_Click(sender As System.Object, e As System.EventArgs) Handles Update200.Click
 
-        Dim formU As New Process()
-        formU.StartInfo.FileName = "C:\NordeTec\classic200upALL.bat"
-        formU.StartInfo.WorkingDirectory = "C:\NordeTec\"
-        formU.Start()
-        formU.WaitForExit()
-        formU.Dispose()
+        Dim updateProcess As New Process()
+        updateProcess.StartInfo.FileName = "C:\NordeTec\classic200upALL.bat"
+        updateProcess.StartInfo.WorkingDirectory = "C:\NordeTec\"
+        updateProcess.Start()
+        updateProcess.WaitForExit()
+        updateProcess.Dispose()
 
     End Sub
 
@@ -104,34 +104,34 @@ Public Class Form1
     Private Sub Update250_Click(sender As System.Object, e As System.EventArgs) Handles Update250.Click
 
        
-        Dim formU As New Process()
-        formU.StartInfo.FileName = "C:\NordeTec\classic250upALL.bat"
-        formU.StartInfo.WorkingDirectory = "C:\NordeTec\"
-        formU.Start()
-        formU.WaitForExit()
-        formU.Dispose()
+        Dim updateProcess As New Process()
+        updateProcess.StartInfo.FileName = "C:\NordeTec\classic250upALL.bat"
+        updateProcess.StartInfo.WorkingDirectory = "C:\NordeTec\"
+        updateProcess.Start()
+        updateProcess.WaitForExit()
+        updateProcess.Dispose()
 
     End Sub
 
     Private Sub Update250KS_Click(sender As System.Object, e As System.EventArgs) Handles Update250KS.Click
 
-        Dim formU As New Process()
-        formU.StartInfo.FileName = "C:\NordeTec\classic250KSupALL.bat"
-        formU.StartInfo.WorkingDirectory = "C:\NordeTec\"
-        formU.Start()
-        formU.WaitForExit()
-        formU.Dispose()
+        Dim updateProcess As New Process()
+        updateProcess.StartInfo.FileName = "C:\NordeTec\classic250KSupALL.bat"
+        updateProcess.StartInfo.WorkingDirectory = "C:\NordeTec\"
+        updateProcess.Start()
+        updateProcess.WaitForExit()
+        updateProcess.Dispose()
 
     End Sub
 
     Private Sub UpdateMNGP_Click(sender As System.Object, e As System.EventArgs) Handles UpdateMNGP.Click
 
-        Dim formU As New Process()
-        formU.StartInfo.FileName = "C:\NordeTec\MNGPupdateALL.bat"
-        formU.StartInfo.WorkingDirectory = "C:\NordeTec\"
-        formU.Start()
-        formU.WaitForExit()
-        formU.Dispose()
+        Dim updateProcess As New Process()
+        updateProcess.StartInfo.FileName = "C:\NordeTec\MNGPupdateALL.bat"
+        updateProcess.StartInfo.WorkingDirectory = "C:\NordeTec\"
+        updateProcess.Start()
+        updateProcess.WaitForExit()
+        updateProcess.Dispose()
 
     End Sub
 
